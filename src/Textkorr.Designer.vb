@@ -6,7 +6,7 @@ Option Explicit On
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
  Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
-Friend Class Textkorr
+Partial Friend Class Textkorr
     
     Private Shared resourceMan As Global.System.Resources.ResourceManager
     
@@ -15,6 +15,7 @@ Friend Class Textkorr
     <Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
     Friend Sub New()
         MyBase.New
+        InitializeComponent()
     End Sub
     
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
