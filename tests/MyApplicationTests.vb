@@ -1,4 +1,3 @@
-
 Public Class MyApplicationTests
 
     Private Class Application
