@@ -22,8 +22,7 @@ Partial Friend Class Textkorr
     Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Bribetec.Textkorr", GetType(Textkorr).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Bribetec.Textkorr", GetType(Textkorr).Assembly)
             End If
             Return resourceMan
         End Get
